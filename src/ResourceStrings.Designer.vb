@@ -24,8 +24,7 @@ Friend Module ResourceStrings
     Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(Global.ResourceKeys.GetString(490), GetType(ResourceStrings).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager(Global.ResourceKeys.GetString(490), GetType(ResourceStrings).Assembly)
             End If
             Return resourceMan
         End Get
